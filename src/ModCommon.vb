@@ -37,4 +37,11 @@ Module ModCommon
         VxmFilter = Nothing
         Pause = Nothing
     End Sub
+    ''' <summary>
+    ''' The program's folder, ending in a separator.
+    ''' </summary>
+    Public Function GetPath() As String
+        GetPath = System.AppDomain.CurrentDomain.BaseDirectory.TrimEnd(System.IO.Path.DirectorySeparatorChar) & _
+            System.IO.Path.DirectorySeparatorChar
+    End Function
 End Module
