@@ -70,7 +70,7 @@ Partial Class FrmMoveMotorAndWaitForDone
         CmbDirection.Cursor = System.Windows.Forms.Cursors.Default
         CmbDirection.RightToLeft = System.Windows.Forms.RightToLeft.No
         CmbDirection.Sorted = False
-        CmbDirection.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        CmbDirection.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         CmbDirection.TabStop = True
         CmbDirection.Visible = True
         CmbDirection.Name = "CmbDirection"
@@ -110,7 +110,7 @@ Partial Class FrmMoveMotorAndWaitForDone
         CmbMotorNum.Cursor = System.Windows.Forms.Cursors.Default
         CmbMotorNum.RightToLeft = System.Windows.Forms.RightToLeft.No
         CmbMotorNum.Sorted = False
-        CmbMotorNum.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        CmbMotorNum.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         CmbMotorNum.TabStop = True
         CmbMotorNum.Visible = True
         CmbMotorNum.Name = "CmbMotorNum"

@@ -61,4 +61,17 @@ Public Class FrmMoveMotorAndWaitForDoneTests
         Assert.Throws(Of NullReferenceException)(Sub() Driver.PortOpen(1, 9600))
         Assert.Throws(Of NullReferenceException)(Function() Filter.AutoFormatCommands("F,", 1))
     End Sub
+
+    <Fact>
+    Public Sub RunExampleKeepsTheListedMotorAndDirectionWhenKeysAreTyped()
+        Const WM_CHAR = &H102
+        Using Form As New FrmMoveMotorAndWaitForDone
+            Form.Show()
+            For Each Typed In {Form.CmbMotorNum, Form.CmbDirection}
+                Typed.WindowTarget.OnMessage(Message.Create(Typed.Handle, WM_CHAR, New IntPtr(AscW("7"c)), IntPtr.Zero))
+            Next
+            Form.CmdExampleRun.PerformClick()
+            Assert.Equal("F," & vbCrLf & "PM-0," & vbCrLf & "I1M400,", Form.TxtCommandsSent.Text)
+        End Using
+    End Sub
 End Class
