@@ -72,9 +72,7 @@ Friend Class FrmMoveMotorAndWaitForDone
     ByVal eventSender As System.Object, _
     ByVal eventArgs As System.ComponentModel.CancelEventArgs) _
     Handles MyBase.Closing
-        Dim Cancel As Short = eventArgs.Cancel
         Call EndMain()
-        eventArgs.Cancel = Cancel
     End Sub
     Private Sub CmdExampleRun_Click( _
     ByVal eventSender As System.Object, _
