@@ -67,8 +67,8 @@ Public Class FrmMoveMotorAndWaitForDoneTests
         Const WM_CHAR = &H102
         Using Form As New FrmMoveMotorAndWaitForDone
             Form.Show()
-            For Each Typed In {Form.CmbMotorNum, Form.CmbDirection}
-                Typed.WindowTarget.OnMessage(Message.Create(Typed.Handle, WM_CHAR, New IntPtr(AscW("7"c)), IntPtr.Zero))
+            For Each Box In {Form.CmbMotorNum, Form.CmbDirection}
+                Box.WindowTarget.OnMessage(Message.Create(Box.Handle, WM_CHAR, New IntPtr(AscW("7"c)), IntPtr.Zero))
             Next
             Form.CmdExampleRun.PerformClick()
             Assert.Equal("F," & vbCrLf & "PM-0," & vbCrLf & "I1M400,", Form.TxtCommandsSent.Text)
